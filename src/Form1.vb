@@ -13,7 +13,7 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Only the textboxes are emptied; the running totals keep their values.
+    ''' The textboxes and the last future value are emptied; the running totals keep their values.
     ''' </summary>
     Private Sub Clearbutton_Click(sender As Object, e As EventArgs) Handles Clearbutton.Click
         investmenttextbox.Clear()
@@ -22,6 +22,7 @@ Public Class Form1
         totalvaluetextbox.Clear()
         totaltranstextbox.Clear()
         futurevaluetextbox.Clear()
+        futurevaluedecimal = 0
     End Sub
 
     Private Sub Calculatebutton_Click(sender As Object, e As EventArgs) Handles Calculatebutton.Click
@@ -41,6 +42,7 @@ Public Class Form1
                     ' gives 1102.50.
                     futurevaluedecimal = investment * Math.Pow((1 + rateofinvestment), timeperiod)
                     futurevaluetextbox.Text = futurevaluedecimal.ToString("C")
+                    totaltransinterger = totaltransinterger + 1
                 Catch errortoo As FormatException
                     MessageBox.Show("Please Enter Numeric Values.", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End Try
@@ -52,12 +54,12 @@ Public Class Form1
         End Try
     End Sub
     Private Sub totalvaluebutton_Click(sender As Object, e As EventArgs) Handles totalvaluebutton.Click
-        ' Each click adds the last calculated value again, even with no new calculation.
+        ' A calculated value is added once; a second click adds nothing until the next calculation.
         totalvaluedecimal = totalvaluedecimal + futurevaluedecimal
+        futurevaluedecimal = 0
         totalvaluetextbox.Text = totalvaluedecimal.ToString("C")
     End Sub
     Private Sub totaltransbutton_Click(sender As Object, e As EventArgs) Handles totaltransbutton.Click
-        totaltransinterger = totaltransinterger + 1
         totaltranstextbox.Text = totaltransinterger.ToString("D")
     End Sub
 End Class

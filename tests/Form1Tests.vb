@@ -76,6 +76,7 @@ Public Class Form1Tests
     Public Sub ClearEmptiesTheBoxesAndKeepsTheTotals()
         Calculate("1000", "0.05", "2")
         Click("totalvaluebutton")
+        Calculate("2000", "0", "1")
         Click("totaltransbutton")
         Click("Clearbutton")
         For Each name In {"investmenttextbox", "termtextbox", "ratetextbox", "totalvaluetextbox", "totaltranstextbox", "futurevaluetextbox"}
@@ -83,13 +84,15 @@ Public Class Form1Tests
         Next
         Click("totalvaluebutton")
         Click("totaltransbutton")
-        Assert.Equal("$2,205.00", Box("totalvaluetextbox").Text)
+        ' The cleared value is not added.
+        Assert.Equal("$1,102.50", Box("totalvaluetextbox").Text)
         Assert.Equal("2", Box("totaltranstextbox").Text)
     End Sub
 
     <Fact>
-    Public Sub TotalFutureValuesAddsTheLastValueEachClick()
+    Public Sub TotalFutureValuesAddsEachCalculationOnce()
         Calculate("1000", "0.05", "2")
+        Click("totalvaluebutton")
         Click("totalvaluebutton")
         Calculate("2000", "0", "1")
         Click("totalvaluebutton")
@@ -97,8 +100,9 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub TotalTransactionsCountsEachClick()
-        Click("totaltransbutton")
+    Public Sub TotalTransactionsCountsTheCalculations()
+        Calculate("1000", "0.05", "2")
+        Calculate("2000", "0", "1")
         Click("totaltransbutton")
         Assert.Equal("2", Box("totaltranstextbox").Text)
     End Sub
