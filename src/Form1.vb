@@ -1,7 +1,7 @@
 Public Class Form1
     Private totalvaluedecimal As Decimal
     Private futurevaluedecimal As Decimal
-    Private totaltransinterger As Integer
+    Private totaltransinteger As Integer
 
     Private Sub Exitbutton_Click(sender As Object, e As EventArgs) Handles Exitbutton.Click
         Close()
@@ -42,7 +42,7 @@ Public Class Form1
                     ' gives 1102.50.
                     futurevaluedecimal = investment * Math.Pow((1 + rateofinvestment), timeperiod)
                     futurevaluetextbox.Text = futurevaluedecimal.ToString("C")
-                    totaltransinterger = totaltransinterger + 1
+                    totaltransinteger = totaltransinteger + 1
                 Catch errortoo As FormatException
                     MessageBox.Show("Please Enter Numeric Values.", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End Try
@@ -60,6 +60,6 @@ Public Class Form1
         totalvaluetextbox.Text = totalvaluedecimal.ToString("C")
     End Sub
     Private Sub totaltransbutton_Click(sender As Object, e As EventArgs) Handles totaltransbutton.Click
-        totaltranstextbox.Text = totaltransinterger.ToString("D")
+        totaltranstextbox.Text = totaltransinteger.ToString("D")
     End Sub
 End Class
