@@ -43,13 +43,13 @@ Public Class Form1
                     futurevaluedecimal = investment * Math.Pow((1 + rateofinvestment), timeperiod)
                     futurevaluetextbox.Text = futurevaluedecimal.ToString("C")
                     totaltransinteger = totaltransinteger + 1
-                Catch errortoo As FormatException
+                Catch ex As FormatException
                     MessageBox.Show("Please Enter Numeric Values.", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End Try
-            Catch errorstillanerror As Exception
+            Catch ex As Exception
                 MessageBox.Show("Please Enter Numeric Values.", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End Try
-        Catch noerrorsonlymoreanerrorthanbefore As Exception
+        Catch ex As Exception
             MessageBox.Show("Please Enter Numeric Values.", "Input Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
     End Sub
